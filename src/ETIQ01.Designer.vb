@@ -299,7 +299,7 @@ Partial Class ETIQ01
         Me.LabelDemonstrativo.Font = New System.Drawing.Font("Microsoft Sans Serif", 48.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelDemonstrativo.Location = New System.Drawing.Point(27, -2)
         Me.LabelDemonstrativo.Name = "LabelDemonstrativo"
-        Me.LabelDemonstrativo.Size = New System.Drawing.Size(523, 62)
+        Me.LabelDemonstrativo.Size = New System.Drawing.Size(523, 80)
         Me.LabelDemonstrativo.TabIndex = 1
         Me.LabelDemonstrativo.Text = "Demonstrativo"
         Me.LabelDemonstrativo.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -49,10 +49,12 @@ Public Class Form1
         TextBoxEAN.Text = 0
         TextBoxLOTE.Text = ""
         TextBoxNumEncomenda.Text = ""
-        ' Changing these two fields reruns the total calculation, which also disables printing.
+        ' These two fields rerun the total calculation only when their text changes, so printing is
+        ' turned off here as well.
         TextBoxQtdCx.Text = 1
         TextBoxQtdPaletes.Text = 1
         TextBoxQtdPorCx.Text = 0
+        ButtonPrint.Enabled = False
     End Sub
 
     Private Sub NovaEti()
