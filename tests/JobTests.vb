@@ -31,10 +31,8 @@ Public Class JobTests
 
     <Fact>
     Public Sub TypingAQuantity_SetsTheTotalAndTurnsPrintOff()
-        Ui.Run(
-            Sub()
-                Dim f = Program.Forms.Form1
-                f.Show()
+        Ui.RunOnMainWindow(
+            Sub(f)
                 f.Button1.PerformClick()
                 f.TextBoxQtdCx.Text = "12"
                 f.TextBoxQtdPaletes.Text = "3"
@@ -45,10 +43,8 @@ Public Class JobTests
 
     <Fact>
     Public Sub Refresh_FillsTheLabelWithTheSsccAndGs1Barcodes()
-        Ui.Run(
-            Sub()
-                Dim f = Program.Forms.Form1
-                f.Show()
+        Ui.RunOnMainWindow(
+            Sub(f)
                 f.Button1.PerformClick()
                 Dim label = Program.Forms.ETIQ01
                 Assert.True(label.Visible)
@@ -71,10 +67,8 @@ Public Class JobTests
         Dim before = Environment.CurrentDirectory
         Try
             Environment.CurrentDirectory = folder
-            Ui.Run(
-                Sub()
-                    Dim f = Program.Forms.Form1
-                    f.Show()
+            Ui.RunOnMainWindow(
+                Sub(f)
                     f.Button1.PerformClick()
                     Dim label = Program.Forms.ETIQ01
                     ' Each window that an earlier test opened moved the label's default place further down.
@@ -108,10 +102,8 @@ Public Class JobTests
 
     <Fact>
     Public Sub Clear_ResetsTheFieldsAndTurnsPrintOff()
-        Ui.Run(
-            Sub()
-                Dim f = Program.Forms.Form1
-                f.Show()
+        Ui.RunOnMainWindow(
+            Sub(f)
                 f.Button1.PerformClick()
                 f.ButtonLimpa.PerformClick()
                 Assert.Equal({"0", "", "", "0", "", "", "1", "1", "0"},
@@ -123,10 +115,8 @@ Public Class JobTests
 
     <Fact>
     Public Sub ClickInQuantityPerBox_EmptiesIt()
-        Ui.Run(
-            Sub()
-                Dim f = Program.Forms.Form1
-                f.Show()
+        Ui.RunOnMainWindow(
+            Sub(f)
                 GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(
                     f.TextBoxQtdPorCx, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
                 Assert.Equal("", f.TextBoxQtdPorCx.Text)
@@ -135,10 +125,8 @@ Public Class JobTests
 
     <Fact>
     Public Sub Exit_ClosesTheMainWindow()
-        Ui.Run(
-            Sub()
-                Dim f = Program.Forms.Form1
-                f.Show()
+        Ui.RunOnMainWindow(
+            Sub(f)
                 f.Button5.PerformClick()
                 Assert.True(f.IsDisposed)
             End Sub)
@@ -147,10 +135,8 @@ Public Class JobTests
     <Fact>
     Public Sub InsertLicence_StoresTheFieldsAndARejectedKeyLeavesTheFormOpen()
         Try
-            Dim messages = Ui.Run(
-                Sub()
-                    Dim f = Program.Forms.Form1
-                    f.Show()
+            Dim messages = Ui.RunOnMainWindow(
+                Sub(f)
                     f.Button2.PerformClick()
                     Dim lic = Program.Forms.FormLicenciamento
                     Assert.True(lic.Visible)
@@ -175,10 +161,8 @@ Public Class JobTests
 
     <Fact>
     Public Sub LabelLoad_KeepsTheDemoBannerWhileUnlicensed()
-        Ui.Run(
-            Sub()
-                Dim f = Program.Forms.Form1
-                f.Show()
+        Ui.RunOnMainWindow(
+            Sub(f)
                 Program.Forms.ETIQ01.Show()
                 Assert.True(Program.Forms.ETIQ01.LabelDemonstrativo.Visible)
                 f.Button1.PerformClick()

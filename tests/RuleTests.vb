@@ -7,10 +7,8 @@ Public Class RuleTests
 
     <Fact>
     Public Sub Total_IsZeroWhenAQuantityIsNotAnInteger()
-        Ui.Run(
-            Sub()
-                Dim f = Program.Forms.Form1
-                f.Show()
+        Ui.RunOnMainWindow(
+            Sub(f)
                 f.Button1.PerformClick()
                 f.TextBoxQtdCx.Text = "x"
                 Assert.Equal("0", f.TextBoxTotalEtiq.Text)
@@ -20,10 +18,8 @@ Public Class RuleTests
 
     <Fact>
     Public Sub Sscc_KeepsAPalletNumberLongerThan11DigitsWhole()
-        Ui.Run(
-            Sub()
-                Dim f = Program.Forms.Form1
-                f.Show()
+        Ui.RunOnMainWindow(
+            Sub(f)
                 f.TextBox1Palete.Text = "123456789012"
                 f.Button1.PerformClick()
                 Assert.Equal("5609618123456789012", Program.Forms.ETIQ01.LabelSSCC.Text)
@@ -33,10 +29,8 @@ Public Class RuleTests
 
     <Fact>
     Public Sub Sscc_APalletNumberThatIsNotANumberThrowsAndPrintStaysOff()
-        Ui.Run(
-            Sub()
-                Dim f = Program.Forms.Form1
-                f.Show()
+        Ui.RunOnMainWindow(
+            Sub(f)
                 f.TextBox1Palete.Text = "abc"
                 Assert.Throws(Of InvalidCastException)(Sub() f.Button1.PerformClick())
                 Assert.False(f.ButtonPrint.Enabled)
@@ -45,10 +39,8 @@ Public Class RuleTests
 
     <Fact>
     Public Sub Label_AFieldLeftEmptyOnTheFormShowsEmpty()
-        Ui.Run(
-            Sub()
-                Dim f = Program.Forms.Form1
-                f.Show()
+        Ui.RunOnMainWindow(
+            Sub(f)
                 f.TextBoxLOTE.Text = ""
                 f.Button1.PerformClick()
                 Assert.Equal("", Program.Forms.ETIQ01.LabelLOTE.Text)

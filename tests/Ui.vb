@@ -3,6 +3,7 @@ Imports System.Runtime.ExceptionServices
 Imports System.Threading
 Imports System.Windows.Forms
 Imports Xunit
+Imports Program = ValdeRio.My.MyProject
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -43,5 +44,14 @@ Friend Module Ui
         worker.Join()
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
         Return messages
+    End Function
+
+    ''' <summary>Runs the steps on the main window, shown as at start (its licence message answered).</summary>
+    Public Function RunOnMainWindow(ByVal steps As Action(Of ValdeRio.Form1)) As List(Of String)
+        Return Run(
+            Sub()
+                Program.Forms.Form1.Show()
+                steps(Program.Forms.Form1)
+            End Sub)
     End Function
 End Module
