@@ -147,9 +147,16 @@ Public Class Form1
         ' NovaEti empties the label first, so fields left blank on the form show blank on the
         ' label.
         NovaEti()
-        ' The text is converted to Long on the way in, so empty or non-numeric text throws here.
+        ' The text is converted to Long on the way in: empty or non-numeric text is refused with a
+        ' message, and the emptied label cannot be printed.
         ' CalculaSSCC must run before CarregaValoresEti, which reads the sscc field it sets.
-        CalculaSSCC(TextBox1Palete.Text)
+        Try
+            CalculaSSCC(TextBox1Palete.Text)
+        Catch ex As Exception
+            ButtonPrint.Enabled = False
+            MsgBox("Insira P.F. Nº 1ª Palete")
+            Exit Sub
+        End Try
         CarregaValoresEti()
         ButtonPrint.Enabled = True
 

@@ -28,13 +28,19 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub Sscc_APalletNumberThatIsNotANumberThrowsAndPrintStaysOff()
-        Ui.RunOnMainWindow(
+    Public Sub Sscc_AnEmptyOrNonNumericPalletNumberIsRefusedAndPrintTurnsOff()
+        Dim messages = Ui.RunOnMainWindow(
             Sub(f)
-                f.TextBox1Palete.Text = "abc"
-                Assert.Throws(Of InvalidCastException)(Sub() f.Button1.PerformClick())
-                Assert.False(f.ButtonPrint.Enabled)
+                For Each pallet In {"abc", ""}
+                    f.TextBox1Palete.Text = "20"
+                    f.Button1.PerformClick()
+                    f.TextBox1Palete.Text = pallet
+                    f.Button1.PerformClick()
+                    Assert.False(f.ButtonPrint.Enabled)
+                    Assert.Equal("", Program.Forms.ETIQ01.LabelSSCC.Text)
+                Next
             End Sub)
+        Assert.Equal({JobTests.Demo, "Insira P.F. Nº 1ª Palete", "Insira P.F. Nº 1ª Palete"}, messages)
     End Sub
 
     <Fact>
