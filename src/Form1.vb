@@ -12,7 +12,7 @@ Public Class Form1
         Me.Close()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrint.Click
+    Private Sub ButtonPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrint.Click
         ETIQ01.Visible = True
         ETIQ01.BringToFront()
         ETIQ01.Focus()
