@@ -92,21 +92,14 @@ Public Class Form1
         ETIQ01.LabelRFa.Text = TextBoxRef.Text
         ETIQ01.LabelSSCC.Text = sscc
         '
-        Dim Str2 As String
-        Dim Str3 As String
-        Dim Str4 As String
         ' The digit prefixes are GS1 Application Identifiers: 02 content item, 37 count, 11
         ' production date, 400 order number, 241 customer part number, 10 batch, 00 SSCC. The
         ' marker characters in front of each one must stay exactly as written.
-        Str4 = "Ê" & "02" & TextBoxEAN.Text & "Ê" & "37" & TextBoxQtdCx.Text & "Ê" & _
-               "11" & TextBoxDataFabrico.Text
-        Str3 = "Ë" & "400" & TextBoxNumEncomenda.Text & "Ë" & "241" & TextBoxRef.Text
-        Str2 = "Ê" & "00" & sscc
-        '
-        ETIQ01.BarcodeProfessional1.Code = Str2
+        ETIQ01.BarcodeProfessional1.Code = "Ê" & "00" & sscc
         ETIQ01.BarcodeProfessional2.Code = "Ê" & "10" & TextBoxLOTE.Text & "Ë" & "241" & TextBoxRef.Text
-        ETIQ01.BarcodeProfessional3.Code = Str3
-        ETIQ01.BarcodeProfessional4.Code = Str4
+        ETIQ01.BarcodeProfessional3.Code = "Ë" & "400" & TextBoxNumEncomenda.Text & "Ë" & "241" & TextBoxRef.Text
+        ETIQ01.BarcodeProfessional4.Code = "Ê" & "02" & TextBoxEAN.Text & "Ê" & "37" & TextBoxQtdCx.Text & "Ê" & _
+                                           "11" & TextBoxDataFabrico.Text
 
 
     End Sub
